@@ -172,9 +172,9 @@ Public Class Form1
             Dim d As Double = (ax * cx) + (ay * cy) + (az * cz)
             Dim ab As Double = (bx * ax) + (by * ay) + (bz * az)
 
-            Dim x As Double = (d * bx) + (ab * ax)
-            Dim y As Double = (d * by) + (ab * ay)
-            Dim z As Double = (d * bz) + (ab * az)
+            Dim x As Double = (d * bx) - (ab * cx)
+            Dim y As Double = (d * by) - (ab * cy)
+            Dim z As Double = (d * bz) - (ab * cz)
 
             ' The j and k parts are wrapped in parentheses, so a negative value reads as "+ (-2)j"
             ' rather than a doubled sign.
