@@ -58,7 +58,7 @@ Partial Public Class Form1
 
     End Function
     'End Math Functions
-    Private Sub Form1_Load(sender As Object, e As EventArgs)
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         MetroTabControl1.SelectedIndex = 0
     End Sub
     'Vector Functions
@@ -320,6 +320,59 @@ Partial Public Class Form1
         ' points away from. The plane z - 5 = 0 and the point (0, 0, 2) give -3. A zero normal
         ' gives NaN or Infinity.
         DeltaX = ((tx * vx1) + (ty * vx2) + (tz * vx3) + _d) / deltaT
+        MetroTextBox112.Text = DeltaX
+    End Sub
+
+    Private Sub MetroTile13_Click(sender As Object, e As EventArgs) Handles MetroTile13.Click
+        Dim DeltaX As Double
+        Dim crossx As Double
+        Dim crossy As Double
+        Dim crossz As Double
+
+        Dim vx1 As Double = CDbl(MetroTextBox101.Text)
+        Dim vx2 As Double = CDbl(MetroTextBox102.Text)
+        Dim vx3 As Double = CDbl(MetroTextBox103.Text)
+        Dim tx As Double = CDbl(MetroTextBox98.Text)
+        Dim ty As Double = CDbl(MetroTextBox99.Text)
+        Dim tz As Double = CDbl(MetroTextBox100.Text)
+        Dim wx As Double = CDbl(MetroTextBox95.Text)
+        Dim wy As Double = CDbl(MetroTextBox96.Text)
+        Dim wz As Double = CDbl(MetroTextBox97.Text)
+        Dim sx As Double = CDbl(MetroTextBox92.Text)
+        Dim sy As Double = CDbl(MetroTextBox93.Text)
+        Dim sz As Double = CDbl(MetroTextBox94.Text)
+        ' The shortest distance is |(w - v)·(t × s)| / |t × s|. Parallel lines have t × s = 0;
+        ' their distance is that of Line 2's point from Line 1, |(w - v) × t| / |t|.
+        crossx = (ty * sz) - (tz * sy)
+        crossy = (tz * sx) - (tx * sz)
+        crossz = (tx * sy) - (ty * sx)
+        Dim deltaT As Double = Math.Sqrt((crossx * crossx) + (crossy * crossy) + (crossz * crossz))
+        If deltaT = 0 Then
+            crossx = ((wy - vx2) * tz) - ((wz - vx3) * ty)
+            crossy = ((wz - vx3) * tx) - ((wx - vx1) * tz)
+            crossz = ((wx - vx1) * ty) - ((wy - vx2) * tx)
+            DeltaX = Math.Sqrt((crossx * crossx) + (crossy * crossy) + (crossz * crossz)) / Math.Sqrt((tx * tx) + (ty * ty) + (tz * tz))
+        Else
+            DeltaX = Math.Abs(((wx - vx1) * crossx) + ((wy - vx2) * crossy) + ((wz - vx3) * crossz)) / deltaT
+        End If
+        MetroTextBox112.Text = DeltaX
+    End Sub
+
+    Private Sub MetroTile15_Click(sender As Object, e As EventArgs) Handles MetroTile15.Click
+        Dim DeltaX As Double
+
+        Dim tx As Double = CDbl(MetroTextBox105.Text)
+        Dim ty As Double = CDbl(MetroTextBox106.Text)
+        Dim tz As Double = CDbl(MetroTextBox107.Text)
+        Dim _d As Double = CDbl(MetroTextBox104.Text)
+        Dim sx As Double = CDbl(MetroTextBox109.Text)
+        Dim sy As Double = CDbl(MetroTextBox110.Text)
+        Dim sz As Double = CDbl(MetroTextBox111.Text)
+        Dim _d2 As Double = CDbl(MetroTextBox108.Text)
+        ' The planes are parallel, so the distance is that of a point of Plane 2, -d2·n2/|n2|²,
+        ' from Plane 1. The planes z - 5 = 0 and 2z - 4 = 0 give 3.
+        Dim lambda As Double = -_d2 / ((sx * sx) + (sy * sy) + (sz * sz))
+        DeltaX = Math.Abs((tx * sx * lambda) + (ty * sy * lambda) + (tz * sz * lambda) + _d) / Math.Sqrt((tx * tx) + (ty * ty) + (tz * tz))
         MetroTextBox112.Text = DeltaX
     End Sub
 
