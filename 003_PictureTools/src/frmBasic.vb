@@ -279,6 +279,8 @@ Public Class frmBasic
 
     Private Sub btnRotateHorizantal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRotateHorizantal.Click
 
+        ' A clone first: under Mono, libgdiplus does not flip a picture that has been drawn.
+        PictureBox1.Image = PictureBox1.Image.Clone()
         PictureBox1.Image.RotateFlip(RotateFlipType.RotateNoneFlipX)
         PictureBox1.Refresh()
     End Sub
@@ -287,6 +289,7 @@ Public Class frmBasic
 
         ' Rotating 180 and flipping on X gives the same result as a flip on Y, which is a vertical
         ' mirror.
+        PictureBox1.Image = PictureBox1.Image.Clone()
         PictureBox1.Image.RotateFlip(RotateFlipType.Rotate180FlipX)
         PictureBox1.Refresh()
     End Sub
@@ -296,8 +299,7 @@ Public Class frmBasic
         save.Filter = "Image Files (.png) | *.png"
         save.Title = "Save image"
         If save.ShowDialog = Windows.Forms.DialogResult.OK Then
-        ' With no format argument, the file extension does not choose the encoding.
-        PictureBox1.Image.Save(save.FileName)
+        PictureBox1.Image.Save(save.FileName, Imaging.ImageFormat.Png)
         ' LoadImage shows Img again, the image from the last Open, and resets the size labels.
         LoadImage()
         End If

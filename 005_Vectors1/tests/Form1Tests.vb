@@ -64,8 +64,8 @@ Public Class Form1Tests
         Enter("1", "2", "3", "4", "5", "6")
         Click("MetroTile1", "TextBox7")
         Enter("x")
-        Dim shown = ModalMessage.Close(Sub() Click("MetroTile1", "TextBox7"))
-        Assert.Equal("Galtaro Calculations: Invalid input.", shown)
+        Dim shown = Modal.Answer(Sub() Click("MetroTile1", "TextBox7"))
+        Assert.Equal("Galtaro Calculations: Invalid input.", Modal.Message(shown))
         Assert.Equal("5i + 7j + 9k", form.Controls("TextBox7").Text)
     End Sub
 End Class

@@ -1,0 +1,114 @@
+Imports Xunit
+
+Public Class frmBasicTests
+    Implements IDisposable
+
+    Private ReadOnly form As New PictureTools.frmBasic()
+
+    Public Sub New()
+        form.Show()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        form.Dispose()
+    End Sub
+
+    ' Puts the picture where File > Open puts it, and lets Open's LoadImage show it.
+    Private Sub Open(picture As Image)
+        SetField(form, "Img", picture)
+        Raise(form, "LoadImage")
+    End Sub
+
+    <Fact>
+    Public Sub OpenShowsThePictureAndItsSize()
+        Open(Make(40, 20))
+        Assert.Equal(New Size(40, 20), form.PictureBox1.Image.Size)
+        Assert.Equal("{Width=40, Height=20}", form.lbloriginalSize.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ResizeByAPercentage()
+        Open(Make(333, 333))
+        form.DomainUpDown1.SelectedIndex = 49
+        Assert.Equal("{Width=166, Height=166}", form.lblModifiedSize.Text)
+        form.btnOk.PerformClick()
+        Assert.Equal(New Size(166, 166), form.PictureBox1.Image.Size)
+    End Sub
+
+    <Fact>
+    Public Sub AnInvalidPercentageIsRefused()
+        Open(Make(40, 20))
+        form.DomainUpDown1.SelectedIndex = 49
+        ' Text typed into the box, which Windows reports as a change and Mono does not.
+        form.DomainUpDown1.Text = "half"
+        Dim shown = Modal.Answer(Sub() Raise(form.DomainUpDown1, "OnSelectedItemChanged", form.DomainUpDown1, EventArgs.Empty))
+        Assert.Equal(": Invalid Percentage", Modal.Message(shown))
+        Assert.Equal("{Width=20, Height=10}", form.lblModifiedSize.Text)
+    End Sub
+
+    <Fact>
+    Public Sub BrightnessFromTheTrackBar()
+        Open(Make(40, 20))
+        form.TrackBarBrightness.Value = 25
+        Raise(form.TrackBarBrightness, "OnScroll", EventArgs.Empty)
+        Assert.Equal("25", form.DomainUpDownBrightness.Text)
+        Assert.True(Near(Color.FromArgb(255, 104, 124), DirectCast(form.PictureBox1.Image, Bitmap).GetPixel(5, 5)))
+    End Sub
+
+    Private Sub Drag(x1 As Integer, y1 As Integer, x2 As Integer, y2 As Integer)
+        form.TabControl1.SelectedTab = form.TabPage3
+        form.btnMakeSelection.PerformClick()
+        Raise(form.PictureBox1, "OnMouseDown", Mouse(x1, y1))
+        Raise(form.PictureBox1, "OnMouseMove", Mouse(x2, y2))
+        Raise(form.PictureBox1, "OnMouseUp", Mouse(x2, y2))
+        form.btnCrop.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub CropToTheDraggedSelection()
+        Open(Make(40, 20))
+        Drag(10, 10, 60, 40)
+        Assert.Equal(New Size(50, 30), form.PictureBox1.Image.Size)
+        Assert.False(form.btnCrop.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub ACropDraggedToTheLeftDoesNothing()
+        Dim picture = Make(40, 20)
+        Open(picture)
+        Drag(60, 40, 10, 10)
+        Assert.Same(picture, form.PictureBox1.Image)
+        Assert.True(form.btnCrop.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub RotateAndFlip()
+        Dim picture = Make(40, 20)
+        picture.SetPixel(0, 0, Color.Blue)
+        Open(picture)
+        form.TabControl1.SelectedTab = form.TabPage4
+        For Each turn In {"btnRotateRight 20 40 19 0", "btnRotateLeft 40 20 0 0", "btnRotateHorizantal 40 20 39 0", "btnRotatevertical 40 20 39 19"}
+            Dim parts = turn.Split(" "c)
+            DirectCast(form.TabPage4.Controls(parts(0)), Button).PerformClick()
+            Dim shown = DirectCast(form.PictureBox1.Image, Bitmap)
+            Assert.Equal(New Size(CInt(parts(1)), CInt(parts(2))), shown.Size)
+            Assert.Equal(Color.Blue.ToArgb(), shown.GetPixel(CInt(parts(3)), CInt(parts(4))).ToArgb())
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub SaveWritesAPng()
+        Dim jpeg = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".jpg")
+        Dim png = IO.Path.ChangeExtension(jpeg, ".png")
+        Make(40, 20).Save(jpeg, Imaging.ImageFormat.Jpeg)
+        Open(Image.FromFile(jpeg))
+        Modal.Answer(Sub() form.SaveToolStripMenuItem.PerformClick(), Sub(dialog) Modal.SaveAs(dialog, png))
+        Assert.Equal(New Byte() {137, 80, 78, 71}, IO.File.ReadAllBytes(png).Take(4).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub ExitClosesTheEditor()
+        form.ExitToolStripMenuItem.PerformClick()
+        Assert.True(form.IsDisposed)
+    End Sub
+End Class
