@@ -956,10 +956,10 @@ namespace CSI
 			score = Math.Round(score, 3);
 			My.MyProject.Forms.Badge.Label5.Text = score.ToString();
 			// The badge tier is 0 below 100, 1 for 100 to 200, 2 above 200 up to 300, and 3 above
-			// 300. Boundary values such as 300.5 fall into tier 3.
+			// 300, so 300.5 gives 3.
 			if (score >= 100 && score <= 200)
 				conc = 1;
-			else if (score > 200 && score < 301)
+			else if (score > 200 && score <= 300)
 				conc = 2;
 			else if (score > 300)
 				conc = 3;
