@@ -46,5 +46,6 @@ Public Class OtherFunctionsTests
         Using saved As New Bitmap(png)
             Assert.True(Near(Color.FromArgb(55, 215, 195), saved.GetPixel(5, 5)))
         End Using
+        IO.File.Delete(png)
     End Sub
 End Class

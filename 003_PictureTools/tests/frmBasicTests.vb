@@ -104,6 +104,8 @@ Public Class frmBasicTests
         Open(Image.FromFile(jpeg))
         Modal.Answer(Sub() form.SaveToolStripMenuItem.PerformClick(), Sub(dialog) Modal.SaveAs(dialog, png))
         Assert.Equal(New Byte() {137, 80, 78, 71}, IO.File.ReadAllBytes(png).Take(4).ToArray())
+        IO.File.Delete(jpeg)
+        IO.File.Delete(png)
     End Sub
 
     <Fact>
