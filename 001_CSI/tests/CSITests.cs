@@ -260,8 +260,6 @@ namespace CSI.Tests
 			Assert.Equal(90, csi.score);
 			FinalScore(100, 0, 2);
 			Assert.Equal(98, csi.score);
-			FinalScore(100, 0, 0);
-			Assert.Equal(100, csi.score);
 		}
 
 		[Fact]

@@ -91,8 +91,10 @@ Namespace MetroFramework.Forms
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
-            e.Graphics.FillRectangle(New SolidBrush(StyleColor(m_Style)), 0, 0, ClientSize.Width, 5)
-            TextRenderer.DrawText(e.Graphics, Text, MetroFont(24, False), New Point(20, 20), ForeColor)
+            Using band As New SolidBrush(StyleColor(m_Style)), title As Font = MetroFont(24, False)
+                e.Graphics.FillRectangle(band, 0, 0, ClientSize.Width, 5)
+                TextRenderer.DrawText(e.Graphics, Text, title, New Point(20, 20), ForeColor)
+            End Using
         End Sub
     End Class
 
