@@ -359,21 +359,17 @@ Partial Public Class Form1
     End Sub
 
     Private Sub MetroTile15_Click(sender As Object, e As EventArgs) Handles MetroTile15.Click
-        Dim DeltaX As Double
-
         Dim tx As Double = CDbl(MetroTextBox105.Text)
         Dim ty As Double = CDbl(MetroTextBox106.Text)
         Dim tz As Double = CDbl(MetroTextBox107.Text)
         Dim _d As Double = CDbl(MetroTextBox104.Text)
-        Dim sx As Double = CDbl(MetroTextBox109.Text)
-        Dim sy As Double = CDbl(MetroTextBox110.Text)
-        Dim sz As Double = CDbl(MetroTextBox111.Text)
         Dim _d2 As Double = CDbl(MetroTextBox108.Text)
-        ' The planes are parallel, so the distance is that of a point of Plane 2, -d2·n2/|n2|²,
-        ' from Plane 1. The planes z - 5 = 0 and 2z - 4 = 0 give 3.
-        Dim lambda As Double = -_d2 / ((sx * sx) + (sy * sy) + (sz * sz))
-        DeltaX = Math.Abs((tx * sx * lambda) + (ty * sy * lambda) + (tz * sz * lambda) + _d) / Math.Sqrt((tx * tx) + (ty * ty) + (tz * tz))
-        MetroTextBox112.Text = DeltaX
+        ' Plane 2 is parallel to Plane 1: it shares Plane 1's normal, shown in its own normal
+        ' boxes, and the distance is |d1 - d2| / |n|. The planes z - 5 = 0 and z - 2 = 0 give 3.
+        MetroTextBox109.Text = tx
+        MetroTextBox110.Text = ty
+        MetroTextBox111.Text = tz
+        MetroTextBox112.Text = Math.Abs(_d - _d2) / Math.Sqrt((tx * tx) + (ty * ty) + (tz * tz))
     End Sub
 
     'End Vector Functions

@@ -13,10 +13,11 @@ Public Class Form1Tests
         form.Dispose()
     End Sub
 
-    ' Types the numbers into the MetroTextBoxes with the given numbers.
+    ' Types the numbers into the MetroTextBoxes with the given numbers, which must take typing.
     Private Sub Fill(boxes As String, values As String)
         Dim numbers = boxes.Split(" "c), texts = values.Split(" "c)
         For i = 0 To numbers.Length - 1
+            Assert.False(DirectCast(Box(numbers(i)), TextBox).ReadOnly, "MetroTextBox" & numbers(i))
             Box(numbers(i)).Text = texts(i)
         Next
     End Sub
@@ -120,7 +121,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub DistancePlaneToPlane()
-        Fill("105 106 107 104 109 110 111 108", "0 0 1 -5 0 0 2 -4")
-        Assert.Equal("3", Click(15, "112"))
+        Fill("105 106 107 104 108", "1 2 2 3 -6")
+        Assert.Equal("3 1 2 2", Click(15, "112 109 110 111"))
     End Sub
 End Class
