@@ -118,10 +118,15 @@ Public Class frmBasic
         ' The slider runs from -100 to 100, giving an offset of -1.0 to 1.0. For example, 25 gives
         ' 0.25.
         Dim brightness As Double = 0.01F * Me.TrackBarBrightness.Value
+        ' Under Mono, libgdiplus clamps a result above 1 but wraps one below 0. A darkening is
+        ' therefore drawn on the complement (sign -1), lightened by the opposite offset, which
+        ' clamps at 1, and the complement is taken again after the draw.
+        Dim sign As Single = If(brightness < 0, -1, 1)
+        Dim shift As Single = If(brightness < 0, 1 - brightness, brightness)
         ' The fifth row is the translation row. It adds the offset to red, green and blue, and
         ' leaves alpha at 0. A channel at 0.5 with offset 0.25 becomes 0.75, and results are
         ' clamped to the range 0 to 1.
-        Dim matrixItems As Single()() = New Single()() {New Single() {1, 0, 0, 0, 0}, New Single() {0, 1, 0, 0, 0}, New Single() {0, 0, 1, 0, 0}, New Single() {0, 0, 0, 1, 0}, New Single() {CSng(brightness), CSng(brightness), CSng(brightness), 0, 1}}
+        Dim matrixItems As Single()() = New Single()() {New Single() {sign, 0, 0, 0, 0}, New Single() {0, sign, 0, 0, 0}, New Single() {0, 0, sign, 0, 0}, New Single() {0, 0, 0, 1, 0}, New Single() {shift, shift, shift, 0, 1}}
 
         Dim colorMatrix As New System.Drawing.Imaging.ColorMatrix(matrixItems)
         Dim imageAttributes As New System.Drawing.Imaging.ImageAttributes
@@ -135,6 +140,12 @@ Public Class frmBasic
         Dim bitmap__2 As New System.Drawing.Bitmap(image__1.Width, image__1.Height)
         Dim graphics__3 As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(bitmap__2)
         graphics__3.DrawImage(image__1, New Rectangle(0, 0, bitmap__2.Width + 1, bitmap__2.Height + 1), 0, 0, bitmap__2.Width + 1, bitmap__2.Height + 1, GraphicsUnit.Pixel, imageAttributes)
+        If brightness < 0 Then
+            matrixItems(4) = New Single() {1, 1, 1, 0, 1}
+            imageAttributes.SetColorMatrix(New System.Drawing.Imaging.ColorMatrix(matrixItems), Drawing.Imaging.ColorMatrixFlag.[Default], Drawing.Imaging.ColorAdjustType.Bitmap)
+            graphics__3.CompositingMode = CompositingMode.SourceCopy
+            graphics__3.DrawImage(bitmap__2.Clone(), New Rectangle(0, 0, bitmap__2.Width + 1, bitmap__2.Height + 1), 0, 0, bitmap__2.Width + 1, bitmap__2.Height + 1, GraphicsUnit.Pixel, imageAttributes)
+        End If
 
         PictureBox1.Image = bitmap__2
 
@@ -264,7 +275,9 @@ Public Class frmBasic
     Private Sub btnRotateLeft_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRotateLeft.Click
 
         ' RotateFlip changes the image in place. The PictureBox does not notice, so Refresh is
-        ' needed.
+        ' needed. A clone first: under Mono, libgdiplus aborts rotating an opened picture that has
+        ' been drawn.
+        PictureBox1.Image = PictureBox1.Image.Clone()
         PictureBox1.Image.RotateFlip(RotateFlipType.Rotate270FlipNone)
         PictureBox1.Refresh()
 
@@ -272,6 +285,7 @@ Public Class frmBasic
 
     Private Sub btnRotateRight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRotateRight.Click
 
+        PictureBox1.Image = PictureBox1.Image.Clone()
         PictureBox1.Image.RotateFlip(RotateFlipType.Rotate90FlipNone)
         PictureBox1.Refresh()
 

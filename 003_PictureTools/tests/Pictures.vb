@@ -7,8 +7,8 @@ Friend Module Pictures
     Friend ReadOnly Green As Color = Color.FromArgb(40, 200, 60)
 
     ' A picture whose left half is red and right half green.
-    Friend Function Make(width As Integer, height As Integer) As Bitmap
-        Dim bm As New Bitmap(width, height)
+    Friend Function Make(width As Integer, height As Integer, Optional format As Imaging.PixelFormat = Imaging.PixelFormat.Format32bppArgb) As Bitmap
+        Dim bm As New Bitmap(width, height, format)
         For y = 0 To height - 1
             For x = 0 To width - 1
                 bm.SetPixel(x, y, If(x < width \ 2, Red, Green))

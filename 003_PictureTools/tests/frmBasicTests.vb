@@ -53,6 +53,10 @@ Public Class frmBasicTests
         Raise(form.TrackBarBrightness, "OnScroll", EventArgs.Empty)
         Assert.Equal("25", form.DomainUpDownBrightness.Text)
         Assert.True(Near(Color.FromArgb(255, 104, 124), DirectCast(form.PictureBox1.Image, Bitmap).GetPixel(5, 5)))
+        ' Lowering it stops a channel at 0: red (200, 40, 60) at -20 gives (149, 0, 9).
+        form.TrackBarBrightness.Value = -20
+        Raise(form.TrackBarBrightness, "OnScroll", EventArgs.Empty)
+        Assert.True(Near(Color.FromArgb(149, 0, 9), DirectCast(form.PictureBox1.Image, Bitmap).GetPixel(5, 5)))
     End Sub
 
     Private Sub Drag(x1 As Integer, y1 As Integer, x2 As Integer, y2 As Integer)
@@ -83,9 +87,12 @@ Public Class frmBasicTests
 
     <Fact>
     Public Sub RotateAndFlip()
-        Dim picture = Make(40, 20)
+        Dim picture = Make(40, 20, Imaging.PixelFormat.Format24bppRgb)
         picture.SetPixel(0, 0, Color.Blue)
-        Open(picture)
+        ' Opened as File > Open does, from a 24-bit PNG on disk.
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".png")
+        picture.Save(file, Imaging.ImageFormat.Png)
+        Open(Image.FromFile(file))
         form.TabControl1.SelectedTab = form.TabPage4
         For Each turn In {"btnRotateRight 20 40 19 0", "btnRotateLeft 40 20 0 0", "btnRotateHorizantal 40 20 39 0", "btnRotatevertical 40 20 39 19"}
             Dim parts = turn.Split(" "c)
@@ -94,6 +101,7 @@ Public Class frmBasicTests
             Assert.Equal(New Size(CInt(parts(1)), CInt(parts(2))), shown.Size)
             Assert.Equal(Color.Blue.ToArgb(), shown.GetPixel(CInt(parts(3)), CInt(parts(4))).ToArgb())
         Next
+        IO.File.Delete(file)
     End Sub
 
     <Fact>
