@@ -554,6 +554,17 @@ namespace CSI
 			return false;
 		}
 
+		// Under Mono, a NumericUpDown that has written back its own unchanged text takes the next
+		// key typed as its own and does not parse it, so Value misses a one-key answer. OK reads
+		// the box's text here, kept within Minimum and Maximum as the box does; text that is not
+		// a number leaves Value as it is.
+		internal static void ReadTypedText(NumericUpDown box)
+		{
+			decimal typed;
+			if (decimal.TryParse(box.Text, out typed))
+				box.Value = Math.Min(Math.Max(typed, box.Minimum), box.Maximum);
+		}
+
 		public void StartTheQuiz()
 		{
 			// create two random numbers to add, then show them in two labels
@@ -679,6 +690,7 @@ namespace CSI
 		#region "round one answers; at the end round two starts with its own timer"
 		private void Button1_Click(object eventSender, EventArgs eventArgs)
 		{
+			ReadTypedText(NumericUpDown1);
 			count1 += 1;
 			if (Level == 1)
 			{
@@ -799,6 +811,7 @@ namespace CSI
 		#region "vowel quiz count and score"
 		private void Button3_Click(object eventSender, EventArgs eventArgs)
 		{
+			ReadTypedText(NumericUpDown2);
 			count2 += 1;
 			// The 10th click ends the round without checking the answer shown, matching round 1.
 			if (count2 <= 9)
@@ -922,6 +935,7 @@ namespace CSI
 		private void Button6_Click(object eventSender, EventArgs eventArgs)
 		{
 			int conc = default;
+			ReadTypedText(NumericUpDown3);
 
 			// A zero-prime round would divide by zero below, so it instead subtracts the guess. An
 			// answer of 0 costs nothing.

@@ -87,6 +87,7 @@ namespace CSI
 
 		private void Button1_Click(object eventSender, EventArgs eventArgs)
 		{
+			CSI.ReadTypedText(NumericUpDown1);
 			My.MyProject.Forms.CSI.extend = Convert.ToInt32(NumericUpDown1.Value);
 			My.MyProject.Forms.CSI.Level = CheckBox1.Checked ? 1 : 0;
 			this.Close();

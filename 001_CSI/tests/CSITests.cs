@@ -26,12 +26,12 @@ namespace CSI.Tests
 			return int.Parse(csi.Label1.Text) + int.Parse(csi.Label3.Text);
 		}
 
-		// Answers round 1's sums, the wrong ones off by miss.
+		// Answers round 1's sums, the wrong ones off by miss, typed into the box as the user does.
 		void AnswerSums(int right, int wrong, int miss)
 		{
 			for (int i = 0; i < right + wrong; i++)
 			{
-				csi.NumericUpDown1.Value = Sum() + (i < right ? 0 : miss);
+				csi.NumericUpDown1.Text = (Sum() + (i < right ? 0 : miss)).ToString();
 				csi.Button1.PerformClick();
 			}
 		}
@@ -72,27 +72,27 @@ namespace CSI.Tests
 			csi.Button8.PerformClick();
 			var extend = My.MyProject.Forms.TimeExtend;
 			Assert.True(extend.Visible);
-			extend.NumericUpDown1.Value = 30;
+			extend.NumericUpDown1.Text = "5";
 			extend.CheckBox1.Checked = true;
 			extend.Button1.PerformClick();
 			Assert.True(extend.IsDisposed);
-			Assert.Equal(30, csi.extend);
+			Assert.Equal(5, csi.extend);
 			Assert.Equal(1, csi.Level);
 
 			csi.Button2.PerformClick();
-			Assert.Equal("Time Left: 210 seconds", csi.timeLabel.Text);
+			Assert.Equal("Time Left: 185 seconds", csi.timeLabel.Text);
 			for (int i = 0; i < 19; i++)
 			{
 				Assert.InRange(csi.addend1, 65, 999);
 				Assert.InRange(csi.addend2, 65, 999);
-				csi.NumericUpDown1.Value = Sum();
+				csi.NumericUpDown1.Text = Sum().ToString();
 				csi.Button1.PerformClick();
 			}
 			Assert.False(csi.Label6.Visible);
 			csi.Button1.PerformClick();
 			Assert.True(csi.Label6.Visible);
 			Assert.Equal(20, csi.Label6.Text.Length);
-			Assert.Equal(210 + 19 * 5 - 30, csi.score);
+			Assert.Equal(185 + 19 * 5 - 5, csi.score);
 		}
 
 		[Fact]
@@ -103,7 +103,7 @@ namespace CSI.Tests
 			Assert.Equal(15, csi.Label6.Text.Length);
 			for (int i = 0; i < 10; i++)
 			{
-				csi.NumericUpDown2.Value = Vowels();
+				csi.NumericUpDown2.Text = Vowels().ToString();
 				csi.Button3.PerformClick();
 			}
 			Assert.False(csi.Timer2.Enabled);
@@ -133,7 +133,7 @@ namespace CSI.Tests
 			Drive.Tick(csi.Timer3);
 			Assert.False(csi.Timer3.Enabled);
 			Assert.True(csi.Button6.Visible);
-			csi.NumericUpDown3.Value = primes;
+			csi.NumericUpDown3.Text = primes.ToString();
 			double before = csi.score;
 			csi.Button6.PerformClick();
 			Assert.Equal(before + (primes == 0 ? 0 : 20), csi.score);
@@ -228,7 +228,7 @@ namespace CSI.Tests
 			double before = csi.score;
 			for (int i = 0; i < 9; i++)
 			{
-				csi.NumericUpDown2.Value = Vowels() + (i < 8 ? 0 : 3);
+				csi.NumericUpDown2.Text = (Vowels() + (i < 8 ? 0 : 3)).ToString();
 				csi.Button3.PerformClick();
 			}
 			csi.timeLeft = 100;
@@ -244,7 +244,7 @@ namespace CSI.Tests
 			Drive.Set(csi, "primes", primes);
 			csi.Panel1.Visible = csi.Button6.Visible = csi.NumericUpDown3.Visible = true;
 			csi.Button6.Enabled = true;
-			csi.NumericUpDown3.Value = answer;
+			csi.NumericUpDown3.Text = answer.ToString();
 			csi.Button6.PerformClick();
 			return My.MyProject.Forms.Badge.Label4.Text;
 		}
