@@ -10,8 +10,10 @@ Public Class frmBasic
         op.Title = "Select image"
         If op.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' Image.FromFile keeps the file locked for as long as Img is alive.
+            Dim previous As Image = Img
             Img = Image.FromFile(op.FileName)
             LoadImage()
+            If previous IsNot Nothing Then previous.Dispose()
 
         End If
     End Sub
@@ -27,6 +29,7 @@ Public Class frmBasic
 
         ' This is the base size for every percentage resize.
         OriginalImageSize = New Size(originalWidth, originalHeight)
+        DomainUpDown1_SelectedItemChanged(Nothing, Nothing)
         SetResizeInfo()
     End Sub
 
@@ -82,7 +85,7 @@ Public Class frmBasic
         Dim percentage As Integer = 0
         Try
             percentage = Convert.ToInt32(DomainUpDown1.Text)
-            ' Scales both sides of the loaded image and truncates by integer division. For
+            ' Scales both sides of the base size and truncates by integer division. For
             ' example, 640x480 at 50% gives 320x240, and 333x333 at 50% gives 166x166. Text that
             ' is not a number, or overflows, lands in the Catch.
             ModifiedImageSize = New Size(OriginalImageSize.Width * percentage \ 100, OriginalImageSize.Height * percentage \ 100)
@@ -99,11 +102,14 @@ Public Class frmBasic
     Private Sub btnOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOk.Click
 
         ' Works from the displayed image, so an earlier crop or rotation is kept.
+        If PictureBox1.Image Is Nothing Then Exit Sub
         Dim originalImage As New Bitmap(PictureBox1.Image)
         Dim modifiedImage As New Bitmap(ModifiedImageSize.Width, ModifiedImageSize.Height)
 
         Dim graphic As Graphics = Graphics.FromImage(modifiedImage)
         graphic.DrawImage(originalImage, 0, 0, modifiedImage.Width + 1, modifiedImage.Height + 1)
+        graphic.Dispose()
+        originalImage.Dispose()
 
 
         PictureBox1.Image = modifiedImage
@@ -114,6 +120,7 @@ Public Class frmBasic
     End Sub
     Private Sub TrackBarBrightness_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TrackBarBrightness.Scroll
         DomainUpDownBrightness.Text = TrackBarBrightness.Value
+        If Img Is Nothing Then Exit Sub
 
         ' The slider runs from -100 to 100, giving an offset of -1.0 to 1.0. For example, 25 gives
         ' 0.25.
@@ -146,8 +153,16 @@ Public Class frmBasic
             graphics__3.CompositingMode = CompositingMode.SourceCopy
             graphics__3.DrawImage(bitmap__2.Clone(), New Rectangle(0, 0, bitmap__2.Width + 1, bitmap__2.Height + 1), 0, 0, bitmap__2.Width + 1, bitmap__2.Height + 1, GraphicsUnit.Pixel, imageAttributes)
         End If
+        graphics__3.Dispose()
+        imageAttributes.Dispose()
 
+        ' The picture this step replaces is released, unless it is Img, which the next step uses.
+        Dim replaced As Image = PictureBox1.Image
         PictureBox1.Image = bitmap__2
+        If replaced IsNot Img Then replaced.Dispose()
+        ' The picture shown is Img's size again, so a percentage resize starts from it.
+        OriginalImageSize = bitmap__2.Size
+        DomainUpDown1_SelectedItemChanged(Nothing, Nothing)
 
     End Sub
 
@@ -214,8 +229,9 @@ Public Class frmBasic
                         cropWidth = e.X - cropX
                         cropHeight = e.Y - cropY
                         ' draw the rectangle
-                        PictureBox1.CreateGraphics().DrawRectangle( _
-                            cropPen, cropX, cropY, cropWidth, cropHeight)
+                        Using selection As Graphics = PictureBox1.CreateGraphics()
+                            selection.DrawRectangle(cropPen, cropX, cropY, cropWidth, cropHeight)
+                        End Using
                     End If
                 Catch
                     If Err.Number = 5 Then Exit Sub
@@ -229,8 +245,8 @@ Public Class frmBasic
             ' set the cursor
             Me.Cursor = Cursors.Default
             Try
-                ' Dragging left gives a negative width, so no crop happens.
-                If cropWidth < 1 Then Exit Sub
+                ' Dragging left or up gives a negative width or height, so no crop happens.
+                If cropWidth < 1 OrElse cropHeight < 1 Then Exit Sub
                 'original image
                 Dim bt As Bitmap : Dim g As Graphics
                 Dim destrect As Rectangle = New Rectangle(cropX, cropY, cropWidth, cropHeight)
@@ -248,11 +264,16 @@ Public Class frmBasic
                 g.CompositingQuality = Drawing2D.CompositingQuality.HighQuality
                 'draw rectangle 
                 g.DrawImage(bmpImage, 0, 0, destrect, GraphicsUnit.Pixel)
+                g.Dispose()
+                bmpImage.Dispose()
 
                 PictureBox1.Image = bt
                 PictureBox1.Width = bt.Width
                 PictureBox1.Height = bt.Height
                 PictureBoxLocation()
+                ' A percentage resize now starts from the cropped size.
+                OriginalImageSize = bt.Size
+                DomainUpDown1_SelectedItemChanged(Nothing, Nothing)
                 ' Crop stays off until Make Selection is pressed again.
                 btnCrop.Enabled = False
             Catch ex As Exception
@@ -276,24 +297,33 @@ Public Class frmBasic
 
         ' RotateFlip changes the image in place. The PictureBox does not notice, so Refresh is
         ' needed. A clone first: under Mono, libgdiplus aborts rotating an opened picture that has
-        ' been drawn.
+        ' been drawn. The sizes for a percentage resize turn with the picture.
+        If PictureBox1.Image Is Nothing Then Exit Sub
         PictureBox1.Image = PictureBox1.Image.Clone()
         PictureBox1.Image.RotateFlip(RotateFlipType.Rotate270FlipNone)
         PictureBox1.Refresh()
+        OriginalImageSize = New Size(OriginalImageSize.Height, OriginalImageSize.Width)
+        ModifiedImageSize = New Size(ModifiedImageSize.Height, ModifiedImageSize.Width)
+        SetResizeInfo()
 
     End Sub
 
     Private Sub btnRotateRight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRotateRight.Click
 
+        If PictureBox1.Image Is Nothing Then Exit Sub
         PictureBox1.Image = PictureBox1.Image.Clone()
         PictureBox1.Image.RotateFlip(RotateFlipType.Rotate90FlipNone)
         PictureBox1.Refresh()
+        OriginalImageSize = New Size(OriginalImageSize.Height, OriginalImageSize.Width)
+        ModifiedImageSize = New Size(ModifiedImageSize.Height, ModifiedImageSize.Width)
+        SetResizeInfo()
 
     End Sub
 
     Private Sub btnRotateHorizantal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRotateHorizantal.Click
 
         ' A clone first: under Mono, libgdiplus does not flip a picture that has been drawn.
+        If PictureBox1.Image Is Nothing Then Exit Sub
         PictureBox1.Image = PictureBox1.Image.Clone()
         PictureBox1.Image.RotateFlip(RotateFlipType.RotateNoneFlipX)
         PictureBox1.Refresh()
@@ -303,6 +333,7 @@ Public Class frmBasic
 
         ' Rotating 180 and flipping on X gives the same result as a flip on Y, which is a vertical
         ' mirror.
+        If PictureBox1.Image Is Nothing Then Exit Sub
         PictureBox1.Image = PictureBox1.Image.Clone()
         PictureBox1.Image.RotateFlip(RotateFlipType.Rotate180FlipX)
         PictureBox1.Refresh()
@@ -312,7 +343,7 @@ Public Class frmBasic
         Dim save As New SaveFileDialog
         save.Filter = "Image Files (.png) | *.png"
         save.Title = "Save image"
-        If save.ShowDialog = Windows.Forms.DialogResult.OK Then
+        If PictureBox1.Image IsNot Nothing AndAlso save.ShowDialog = Windows.Forms.DialogResult.OK Then
         PictureBox1.Image.Save(save.FileName, Imaging.ImageFormat.Png)
         ' LoadImage shows Img again, the image from the last Open, and resets the size labels.
         LoadImage()

@@ -28,7 +28,12 @@ Public Class frmBasicTests
 
     <Fact>
     Public Sub ResizeByAPercentage()
+        form.btnOk.PerformClick()
+        Assert.Null(form.PictureBox1.Image)
         Open(Make(333, 333))
+        ' OK at the 100% shown keeps the size.
+        form.btnOk.PerformClick()
+        Assert.Equal(New Size(333, 333), form.PictureBox1.Image.Size)
         form.DomainUpDown1.SelectedIndex = 49
         Assert.Equal("{Width=166, Height=166}", form.lblModifiedSize.Text)
         form.btnOk.PerformClick()
@@ -48,6 +53,8 @@ Public Class frmBasicTests
 
     <Fact>
     Public Sub BrightnessFromTheTrackBar()
+        Raise(form.TrackBarBrightness, "OnScroll", EventArgs.Empty)
+        Assert.Null(form.PictureBox1.Image)
         Open(Make(40, 20))
         form.TrackBarBrightness.Value = 25
         Raise(form.TrackBarBrightness, "OnScroll", EventArgs.Empty)
@@ -74,6 +81,11 @@ Public Class frmBasicTests
         Drag(10, 10, 60, 40)
         Assert.Equal(New Size(50, 30), form.PictureBox1.Image.Size)
         Assert.False(form.btnCrop.Enabled)
+        ' A percentage then applies to the cropped picture.
+        form.TabControl1.SelectedTab = form.TabPage1
+        form.DomainUpDown1.SelectedIndex = 49
+        form.btnOk.PerformClick()
+        Assert.Equal(New Size(25, 15), form.PictureBox1.Image.Size)
     End Sub
 
     <Fact>
@@ -87,6 +99,10 @@ Public Class frmBasicTests
 
     <Fact>
     Public Sub RotateAndFlip()
+        For Each button As Button In form.TabPage4.Controls
+            button.PerformClick()
+        Next
+        Assert.Null(form.PictureBox1.Image)
         Dim picture = Make(40, 20, Imaging.PixelFormat.Format24bppRgb)
         picture.SetPixel(0, 0, Color.Blue)
         ' Opened as File > Open does, from a 24-bit PNG on disk.
@@ -99,6 +115,7 @@ Public Class frmBasicTests
             DirectCast(form.TabPage4.Controls(parts(0)), Button).PerformClick()
             Dim shown = DirectCast(form.PictureBox1.Image, Bitmap)
             Assert.Equal(New Size(CInt(parts(1)), CInt(parts(2))), shown.Size)
+            Assert.Equal(shown.Size.ToString(), form.lbloriginalSize.Text)
             Assert.Equal(Color.Blue.ToArgb(), shown.GetPixel(CInt(parts(3)), CInt(parts(4))).ToArgb())
         Next
         IO.File.Delete(file)
