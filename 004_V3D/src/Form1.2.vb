@@ -64,7 +64,7 @@ Partial Public Class Form1
     'Vector Functions
     Private Sub MetroTile1_Click(sender As Object, e As EventArgs) Handles MetroTile1.Click
         ' Every CDbl runs before any output is written, so a non-numeric entry leaves all four
-        ' result boxes unchanged.
+        ' result boxes unchanged, and a message says the input is invalid.
         Try
             Dim dblX As Double = CDbl(MetroTextBox2.Text)
             Dim dblY As Double = CDbl(MetroTextBox3.Text)
@@ -77,6 +77,7 @@ Partial Public Class Form1
             MetroTextBox10.Text = dblY / dblMag
             MetroTextBox11.Text = dblZ / dblMag
         Catch
+            MessageBox.Show("Invalid input.")
         End Try
     End Sub
     Private Sub MetroTile2_Click(sender As Object, e As EventArgs) Handles MetroTile2.Click

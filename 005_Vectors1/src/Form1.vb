@@ -183,7 +183,7 @@ Public Class Form1
             TextBox15.Text = res
 
         Catch ex As Exception
-
+            MessageBox.Show("Invalid input.", "Galtaro Calculations", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
