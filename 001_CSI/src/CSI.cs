@@ -645,6 +645,12 @@ namespace CSI
 		#region "start the test"
 		private void Button2_Click(object eventSender, EventArgs eventArgs)
 		{
+			// A start after a timer ran out begins the test again: the earlier try's counters,
+			// score and summary are cleared, and round 2 is hidden until round 1 ends.
+			count1 = correct1 = wrong1 = offset = count2 = correct2 = wrong2 = offset2 = 0;
+			score = 0;
+			sb.Clear();
+			Label5.Visible = Label6.Visible = Button3.Visible = NumericUpDown2.Visible = false;
 			Label1.Visible = true;
 			Label2.Visible = true;
 			Label3.Visible = true;
@@ -663,7 +669,7 @@ namespace CSI
 			timeLabel.Text = "Time Left: " + Conversions.ToString(timeLeft) + " seconds";
 			Timer1.Start();
 			// Button2 comes back through Animator1.Show when a timer runs out, so the test can be
-			// restarted. Counters and score are not reset here.
+			// restarted.
 			Animator1.Hide(Button2, false);
 		}
 		#endregion
@@ -1020,6 +1026,8 @@ namespace CSI
 		#region "make badge and tell user"
 		private void Timer5_Tick(object eventSender, EventArgs eventArgs)
 		{
+			// Stopped first, so it does not fire again while the message box below is open.
+			Timer5.Stop();
 			My.MyProject.Forms.Badge.Button1.Visible = true;
 			My.MyProject.Forms.Badge.Button2.Visible = true;
 			try
@@ -1037,7 +1045,6 @@ namespace CSI
 				MessageBox.Show(ex.ToString());
 				MessageBox.Show("Oops! There was some problem copying the file to your Desktop. Your CSI Badge is saved at: " + Directory.GetCurrentDirectory() + "\\score.png");
 			}
-			Timer5.Stop();
 		}
 		#endregion
 

@@ -174,12 +174,32 @@ namespace CSI.Tests
 		public void TimeRunningOutSaysSoAndBringsTheStartButtonBack()
 		{
 			csi.Button2.PerformClick();
+			AnswerSums(0, 3, 20);
 			csi.timeLeft = 0;
 			var said = Drive.CloseMessages(() => Drive.Tick(csi.Timer1));
-			Assert.StartsWith("Sorry!: You didn't finish in time. You attempted 0 questions.", said);
+			Assert.StartsWith("Sorry!: You didn't finish in time. You attempted 3 questions.", said);
 			Assert.Equal("Time's up!", csi.timeLabel.Text);
 			Assert.False(csi.Timer1.Enabled);
 			Assert.True(csi.Button2.Visible);
+
+			// Start again begins a fresh test: round 1 takes ten answers and scores only these.
+			FinishRoundOne();
+			Assert.Equal(180 + 9 * 5, csi.score);
+			Assert.True(csi.Label6.Visible);
+			for (int i = 0; i < 4; i++) csi.Button3.PerformClick();
+			csi.timeLeft = 0;
+			Drive.CloseMessages(() => Drive.Tick(csi.Timer2));
+			csi.Button2.PerformClick();
+			Assert.False(csi.Label6.Visible);
+			AnswerSums(10, 0, 0);
+			for (int i = 0; i < 9; i++)
+			{
+				csi.NumericUpDown2.Text = Vowels().ToString();
+				csi.Button3.PerformClick();
+			}
+			Assert.True(csi.Timer2.Enabled);
+			csi.Button3.PerformClick();
+			Assert.Equal(180 + 9 * 5 + 150 + 9 * 5, csi.score);
 		}
 
 		[Fact]
