@@ -11,7 +11,13 @@ Public Class frmBasic
         If op.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' Image.FromFile keeps the file locked for as long as Img is alive.
             Dim previous As Image = Img
-            Img = Image.FromFile(op.FileName)
+            ' A file that is not a picture is refused, and the picture shown stays.
+            Try
+                Img = Image.FromFile(op.FileName)
+            Catch ex As Exception
+                MessageBox.Show("Invalid Image")
+                Exit Sub
+            End Try
             LoadImage()
             If previous IsNot Nothing Then previous.Dispose()
 

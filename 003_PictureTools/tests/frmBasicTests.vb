@@ -27,6 +27,34 @@ Public Class frmBasicTests
     End Sub
 
     <Fact>
+    Public Sub OpenRefusesAFileThatIsNotAPicture()
+        Dim picture = Make(40, 20)
+        Open(picture)
+        Dim file = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(file, "not a picture")
+        Dim refused As String = Nothing
+        Modal.Answer(Sub() form.OpenToolStripMenuItem.PerformClick(),
+            Sub(dialog)
+                ' The message that follows the dialog is answered once the dialog has closed.
+                Dim watch As New Timer With {.Interval = 100}
+                AddHandler watch.Tick,
+                    Sub()
+                        Dim box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal AndAlso f IsNot dialog)
+                        If box Is Nothing Then Return
+                        watch.Dispose()
+                        refused = Modal.Message(box)
+                        box.Close()
+                    End Sub
+                watch.Start()
+                dialog.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+            End Sub)
+        Assert.Equal(": Invalid Image", refused)
+        Assert.Same(picture, form.PictureBox1.Image)
+        IO.File.Delete(file)
+    End Sub
+
+    <Fact>
     Public Sub ResizeByAPercentage()
         form.btnOk.PerformClick()
         Assert.Null(form.PictureBox1.Image)
