@@ -646,8 +646,9 @@ namespace CSI
 		private void Button2_Click(object eventSender, EventArgs eventArgs)
 		{
 			// A start after a timer ran out begins the test again: the earlier try's counters,
-			// score and summary are cleared, and round 2 is hidden until round 1 ends.
+			// score and summary are cleared, and round 2 is stopped and hidden until round 1 ends.
 			count1 = correct1 = wrong1 = offset = count2 = correct2 = wrong2 = offset2 = 0;
+			Timer2.Stop();
 			score = 0;
 			sb.Clear();
 			Label5.Visible = Label6.Visible = Button3.Visible = NumericUpDown2.Visible = false;

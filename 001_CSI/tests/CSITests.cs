@@ -182,10 +182,17 @@ namespace CSI.Tests
 			Assert.False(csi.Timer1.Enabled);
 			Assert.True(csi.Button2.Visible);
 
-			// Start again begins a fresh test: round 1 takes ten answers and scores only these.
-			FinishRoundOne();
+			// Round 1 can still be finished after its time ran out, which starts round 2's clock.
+			AnswerSums(7, 0, 0);
+			Assert.True(csi.Timer2.Enabled);
+			// Start again begins a fresh test: round 2 is stopped and hidden, and round 1 takes
+			// ten answers and scores only these.
+			csi.Button2.PerformClick();
+			Assert.False(csi.Timer2.Enabled);
+			Assert.False(csi.Label6.Visible);
+			AnswerSums(10, 0, 0);
 			Assert.Equal(180 + 9 * 5, csi.score);
-			Assert.True(csi.Label6.Visible);
+			// So does Start after round 2's time ran out.
 			for (int i = 0; i < 4; i++) csi.Button3.PerformClick();
 			csi.timeLeft = 0;
 			Drive.CloseMessages(() => Drive.Tick(csi.Timer2));
