@@ -91,12 +91,12 @@ Partial Public Class Form1
 
     Private Sub MetroTile5_Click(sender As Object, e As EventArgs) Handles MetroTile5.Click
         Dim areaofTriangle As Double
-        Dim Ax As Double
-        Dim Ay As Double
-        Dim Az As Double
-        Dim Bx As Double
-        Dim By As Double
-        Dim Bz As Double
+        Dim ABx As Double
+        Dim ABy As Double
+        Dim ABz As Double
+        Dim BCx As Double
+        Dim BCy As Double
+        Dim BCz As Double
 
         Dim CrossX As Double
         Dim CrossY As Double
@@ -113,18 +113,18 @@ Partial Public Class Form1
         Dim PointCz As Double = CDbl(MetroTextBox27.Text)
         ' The edges are AB and BC. Half the length of their cross product is the area, and
         ' collinear points give 0.
-        Ax = PointBx - PointAx
-        Ay = PointBy - PointAy
-        Az = PointBz - PointAz
-        Bx = PointCx - PointBx
-        By = PointCy - PointBy
-        Bz = PointCz - PointBz
+        ABx = PointBx - PointAx
+        ABy = PointBy - PointAy
+        ABz = PointBz - PointAz
+        BCx = PointCx - PointBx
+        BCy = PointCy - PointBy
+        BCz = PointCz - PointBz
 
-        CrossX = (Ay * Bz) - (Az * By)
+        CrossX = (ABy * BCz) - (ABz * BCy)
         ' This is the negated y component of the cross product. The sign has no effect, because it
         ' is squared next.
-        CrossY = (Ax * Bz) - (Az * Bx)
-        CrossZ = (Ax * By) - (Ay * Bx)
+        CrossY = (ABx * BCz) - (ABz * BCx)
+        CrossZ = (ABx * BCy) - (ABy * BCx)
 
         ' For A(0, 0, 0), B(1, 0, 0) and C(1, 1, 0) the cross product is (0, 0, 1), giving an area
         ' of 0.5.
@@ -166,37 +166,37 @@ Partial Public Class Form1
     End Sub
 
     Private Sub MetroTile16_Click(sender As Object, e As EventArgs) Handles MetroTile16.Click
-        Dim PointAx As Double
-        Dim PointAy As Double
-        Dim PointAz As Double
-        Dim PointBx As Double
-        Dim PointBy As Double
-        Dim PointBz As Double
+        Dim tx As Double
+        Dim ty As Double
+        Dim tz As Double
+        Dim sx As Double
+        Dim sy As Double
+        Dim sz As Double
         Dim numerator As Double
         Dim vx1 As Double = CDbl(MetroTextBox61.Text)
         Dim vx2 As Double = CDbl(MetroTextBox62.Text)
         Dim vx3 As Double = CDbl(MetroTextBox63.Text)
-        PointAx = CDbl(MetroTextBox58.Text)
-        PointAy = CDbl(MetroTextBox59.Text)
-        PointAz = CDbl(MetroTextBox60.Text)
+        tx = CDbl(MetroTextBox58.Text)
+        ty = CDbl(MetroTextBox59.Text)
+        tz = CDbl(MetroTextBox60.Text)
         Dim wx As Double = CDbl(MetroTextBox67.Text)
         Dim wy As Double = CDbl(MetroTextBox68.Text)
         Dim wz As Double = CDbl(MetroTextBox69.Text)
-        PointBx = CDbl(MetroTextBox64.Text)
-        PointBy = CDbl(MetroTextBox65.Text)
-        PointBz = CDbl(MetroTextBox66.Text)
-        ' PointA and PointB hold the direction vectors; vx1, vx2 and w hold the line points. μ is
-        ' solved from the x and y equations only, so the result always lies on the second line. It
-        ' meets the first line only if the lines really intersect.
-        numerator = (PointAy * wx) - (PointAx * wy) - (PointAy * vx1) + (PointAx * vx2)
+        sx = CDbl(MetroTextBox64.Text)
+        sy = CDbl(MetroTextBox65.Text)
+        sz = CDbl(MetroTextBox66.Text)
+        ' t and s are the lines' directions, v (vx1 to vx3) and w their points. μ is solved from
+        ' the x and y equations only, so the result always lies on the second line. It meets the
+        ' first line only if the lines really intersect.
+        numerator = (ty * wx) - (tx * wy) - (ty * vx1) + (tx * vx2)
         ' Directions that are parallel in the xy projection give a zero divisor, so the result is
         ' Infinity or NaN.
-        numerator = numerator / ((PointAx * PointBy) - (PointBx * PointAy))
+        numerator = numerator / ((tx * sy) - (sx * ty))
         ' (0, 0, 0) + λ(1, 0, 0) and (2, 1, 0) + μ(0, 1, 0) give μ = -1 and the point (2, 0, 0).
         ' The output boxes are shared with the plane intersection.
-        MetroTextBox113.Text = wx + (numerator * PointBx)
-        MetroTextBox114.Text = wy + (numerator * PointBy)
-        MetroTextBox115.Text = wz + (numerator * PointBz)
+        MetroTextBox113.Text = wx + (numerator * sx)
+        MetroTextBox114.Text = wy + (numerator * sy)
+        MetroTextBox115.Text = wz + (numerator * sz)
     End Sub
     Private Sub MetroTile17_Click(sender As Object, e As EventArgs) Handles MetroTile17.Click
         Dim numerator As Double
@@ -209,20 +209,20 @@ Partial Public Class Form1
         DenominatorX = CDbl(MetroTextBox70.Text)
         DenominatorY = CDbl(MetroTextBox71.Text)
         DenominatorZ = CDbl(MetroTextBox72.Text)
-        Dim lambda As Double = CDbl(MetroTextBox83.Text)
+        Dim ax As Double = CDbl(MetroTextBox83.Text)
         Dim by As Double = CDbl(MetroTextBox84.Text)
         Dim cz As Double = CDbl(MetroTextBox85.Text)
         Dim _d As Double = CDbl(MetroTextBox82.Text)
-        numerator = (lambda * vx1) + (by * vx2) + (cz * vx3) + _d
+        numerator = (ax * vx1) + (by * vx2) + (cz * vx3) + _d
         ' t = -(n·v + d) / (n·dir). A line parallel to the plane gives a zero divisor. The line
         ' (0, 0, 0) + t(0, 0, 1) and the plane z - 5 = 0 give t = 5 and the point (0, 0, 5).
-        numerator = -numerator / ((lambda * DenominatorX) + (by * DenominatorY) + cz * DenominatorZ)
+        numerator = -numerator / ((ax * DenominatorX) + (by * DenominatorY) + cz * DenominatorZ)
         MetroTextBox113.Text = (DenominatorX * numerator) + vx1
         MetroTextBox114.Text = (DenominatorY * numerator) + vx2
         MetroTextBox115.Text = (DenominatorZ * numerator) + vx3
     End Sub
     Private Sub MetroTile10_Click(sender As Object, e As EventArgs) Handles MetroTile10.Click
-        Dim DeltaX As Double
+        Dim distance As Double
 
         Dim firstx As Double = CDbl(MetroTextBox86.Text)
         Dim firsty As Double = CDbl(MetroTextBox87.Text)
@@ -231,8 +231,8 @@ Partial Public Class Form1
         Dim secondy As Double = CDbl(MetroTextBox90.Text)
         Dim secondz As Double = CDbl(MetroTextBox91.Text)
         ' For (0, 0, 0) and (1, 2, 2) the distance is 3.
-        DeltaX = Math.Sqrt(((secondx - firstx) * (secondx - firstx)) + ((secondy - firsty) * (secondy - firsty)) + ((secondz - firstz) * (secondz - firstz)))
-        MetroTextBox112.Text = DeltaX
+        distance = Math.Sqrt(((secondx - firstx) * (secondx - firstx)) + ((secondy - firsty) * (secondy - firsty)) + ((secondz - firstz) * (secondz - firstz)))
+        MetroTextBox112.Text = distance
 
     End Sub
 
@@ -260,13 +260,13 @@ Partial Public Class Form1
         Dim qx As Double = (tx * numerator) + vx1
         Dim qy As Double = (ty * numerator) + vx2
         Dim qz As Double = (tz * numerator) + vx3
-        Dim deltaX As Double = Math.Sqrt(((qx - px) * (qx - px)) + ((qy - py) * (qy - py)) + ((qz - pz) * (qz - pz)))
-        MetroTextBox112.Text = deltaX
+        Dim distance As Double = Math.Sqrt(((qx - px) * (qx - px)) + ((qy - py) * (qy - py)) + ((qz - pz) * (qz - pz)))
+        MetroTextBox112.Text = distance
 
     End Sub
 
     Private Sub MetroTile12_Click(sender As Object, e As EventArgs) Handles MetroTile12.Click
-        Dim DeltaX As Double
+        Dim distance As Double
         Dim tx As Double
         Dim ty As Double
         Dim tz As Double
@@ -283,12 +283,12 @@ Partial Public Class Form1
         ' No absolute value is taken, so the result is signed: negative on the side the normal
         ' points away from. The plane z - 5 = 0 and the point (0, 0, 2) give -3. A zero normal
         ' gives NaN or Infinity.
-        DeltaX = ((tx * vx1) + (ty * vx2) + (tz * vx3) + _d) / deltaT
-        MetroTextBox112.Text = DeltaX
+        distance = ((tx * vx1) + (ty * vx2) + (tz * vx3) + _d) / deltaT
+        MetroTextBox112.Text = distance
     End Sub
 
     Private Sub MetroTile13_Click(sender As Object, e As EventArgs) Handles MetroTile13.Click
-        Dim DeltaX As Double
+        Dim distance As Double
         Dim crossx As Double
         Dim crossy As Double
         Dim crossz As Double
@@ -315,11 +315,11 @@ Partial Public Class Form1
             crossx = ((wy - vx2) * tz) - ((wz - vx3) * ty)
             crossy = ((wz - vx3) * tx) - ((wx - vx1) * tz)
             crossz = ((wx - vx1) * ty) - ((wy - vx2) * tx)
-            DeltaX = Math.Sqrt((crossx * crossx) + (crossy * crossy) + (crossz * crossz)) / Math.Sqrt((tx * tx) + (ty * ty) + (tz * tz))
+            distance = Math.Sqrt((crossx * crossx) + (crossy * crossy) + (crossz * crossz)) / Math.Sqrt((tx * tx) + (ty * ty) + (tz * tz))
         Else
-            DeltaX = Math.Abs(((wx - vx1) * crossx) + ((wy - vx2) * crossy) + ((wz - vx3) * crossz)) / deltaT
+            distance = Math.Abs(((wx - vx1) * crossx) + ((wy - vx2) * crossy) + ((wz - vx3) * crossz)) / deltaT
         End If
-        MetroTextBox112.Text = DeltaX
+        MetroTextBox112.Text = distance
     End Sub
 
     Private Sub MetroTile15_Click(sender As Object, e As EventArgs) Handles MetroTile15.Click
