@@ -8,17 +8,17 @@ Public Class Form1
             ' Each assignment converts the box text to Double implicitly. An empty or non-numeric
             ' entry throws, and the Catch below shows the message. TextBox1 to TextBox3 hold a's
             ' i, j, k parts, and TextBox4 to TextBox6 hold b's.
-            Dim x As Double = TextBox1.Text
-            Dim px As Double = TextBox2.Text
-            Dim ax As Double = TextBox3.Text
-            Dim y As Double = TextBox4.Text
-            Dim py As Double = TextBox5.Text
-            Dim ay As Double = TextBox6.Text
+            Dim ax As Double = TextBox1.Text
+            Dim ay As Double = TextBox2.Text
+            Dim az As Double = TextBox3.Text
+            Dim bx As Double = TextBox4.Text
+            Dim by As Double = TextBox5.Text
+            Dim bz As Double = TextBox6.Text
 
             Dim s(2) As Double
-            s(0) = x + y
-            s(1) = px + py
-            s(2) = ax + ay
+            s(0) = ax + bx
+            s(1) = ay + by
+            s(2) = az + bz
 
             Dim sb As New StringBuilder
 
@@ -41,17 +41,17 @@ Public Class Form1
 
     Private Sub MetroTile2_Click(sender As Object, e As EventArgs) Handles MetroTile2.Click
         Try
-            Dim x As Double = TextBox1.Text
-            Dim px As Double = TextBox2.Text
-            Dim ax As Double = TextBox3.Text
-            Dim y As Double = TextBox4.Text
-            Dim py As Double = TextBox5.Text
-            Dim ay As Double = TextBox6.Text
+            Dim ax As Double = TextBox1.Text
+            Dim ay As Double = TextBox2.Text
+            Dim az As Double = TextBox3.Text
+            Dim bx As Double = TextBox4.Text
+            Dim by As Double = TextBox5.Text
+            Dim bz As Double = TextBox6.Text
 
             Dim d(2) As Double
-            d(0) = x - y
-            d(1) = px - py
-            d(2) = ax - ay
+            d(0) = ax - bx
+            d(1) = ay - by
+            d(2) = az - bz
 
             Dim sb As New StringBuilder
 
@@ -69,17 +69,17 @@ Public Class Form1
 
     Private Sub MetroTile3_Click(sender As Object, e As EventArgs) Handles MetroTile3.Click
         Try
-            Dim x As Double = TextBox1.Text
-            Dim px As Double = TextBox2.Text
-            Dim ax As Double = TextBox3.Text
-            Dim y As Double = TextBox4.Text
-            Dim py As Double = TextBox5.Text
-            Dim ay As Double = TextBox6.Text
+            Dim ax As Double = TextBox1.Text
+            Dim ay As Double = TextBox2.Text
+            Dim az As Double = TextBox3.Text
+            Dim bx As Double = TextBox4.Text
+            Dim by As Double = TextBox5.Text
+            Dim bz As Double = TextBox6.Text
 
             Dim p(2) As Double
-            p(0) = x * y
-            p(1) = px * py
-            p(2) = ax * ay
+            p(0) = ax * bx
+            p(1) = ay * by
+            p(2) = az * bz
 
             ' For a = (1,2,3), b = (4,5,6) this is 4 + 10 + 18 = 32.
             Dim s As Double = p(0) + p(1) + p(2)
@@ -92,19 +92,19 @@ Public Class Form1
 
     Private Sub MetroTile4_Click(sender As Object, e As EventArgs) Handles MetroTile4.Click
         Try
-            Dim x As Double = TextBox1.Text
-            Dim px As Double = TextBox2.Text
-            Dim ax As Double = TextBox3.Text
-            Dim y As Double = TextBox4.Text
-            Dim py As Double = TextBox5.Text
-            Dim ay As Double = TextBox6.Text
+            Dim ax As Double = TextBox1.Text
+            Dim ay As Double = TextBox2.Text
+            Dim az As Double = TextBox3.Text
+            Dim bx As Double = TextBox4.Text
+            Dim by As Double = TextBox5.Text
+            Dim bz As Double = TextBox6.Text
 
             Dim a(2) As Double
             ' This is a × b by the determinant rule. For a = (1,0,0), b = (0,1,0) it gives
             ' (0,0,1), shown as "0i - 0j + 1k".
-            a(0) = (px * ay) - (ax * py)
-            a(1) = (ax * y) - (x * ay)
-            a(2) = (x * py) - (px * y)
+            a(0) = (ay * bz) - (az * by)
+            a(1) = (az * bx) - (ax * bz)
+            a(2) = (ax * by) - (ay * bx)
 
             Dim sb As New StringBuilder
 
@@ -122,26 +122,26 @@ Public Class Form1
 
     Private Sub MetroTile5_Click(sender As Object, e As EventArgs) Handles MetroTile5.Click
         Try
-            Dim y As Double = TextBox4.Text
-            Dim py As Double = TextBox5.Text
-            Dim ay As Double = TextBox6.Text
+            Dim bx As Double = TextBox4.Text
+            Dim by As Double = TextBox5.Text
+            Dim bz As Double = TextBox6.Text
             Dim cx As Double = TextBox12.Text
             Dim cy As Double = TextBox13.Text
             Dim cz As Double = TextBox14.Text
-            Dim x As Double = TextBox1.Text
-            Dim px As Double = TextBox2.Text
-            Dim ax As Double = TextBox3.Text
+            Dim ax As Double = TextBox1.Text
+            Dim ay As Double = TextBox2.Text
+            Dim az As Double = TextBox3.Text
 
             Dim v(2) As Double
-            v(0) = x
-            v(1) = px
-            v(2) = ax
+            v(0) = ax
+            v(1) = ay
+            v(2) = az
 
             Dim bc(2) As Double
             ' This is b × c, with TextBox12 to TextBox14 holding c's i, j, k parts.
-            bc(0) = (py * cz) - (ay * cy)
-            bc(1) = (ay * cx) - (y * cz)
-            bc(2) = (y * cy) - (py * cx)
+            bc(0) = (by * cz) - (bz * cy)
+            bc(1) = (bz * cx) - (bx * cz)
+            bc(2) = (bx * cy) - (by * cx)
 
             Dim d(3) As Double
             For i = 0 To 2
