@@ -62,15 +62,15 @@ Public Class frmBasic
         PictureBoxLocation()
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        BindDomainIUpDown()
+    Private Sub frmBasic_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        BindDomainUpDown()
         ' Crop is off until a selection has been started.
         btnCrop.Enabled = False
 
 
     End Sub
 
-    Private Sub BindDomainIUpDown()
+    Private Sub BindDomainUpDown()
 
         For Count As Integer = 1 To 999
             DomainUpDown1.Items.Add(Count)
@@ -149,25 +149,24 @@ Public Class frmBasic
         ' Brightness always starts from Img, the image from the last Open, not from the displayed
         ' one, so repeated scrolls never stack. A resize, crop or rotation shown at the time is
         ' not carried into the result.
-        Dim image__1 As System.Drawing.Image = Img
-        Dim bitmap__2 As New System.Drawing.Bitmap(image__1.Width, image__1.Height)
-        Dim graphics__3 As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(bitmap__2)
-        graphics__3.DrawImage(image__1, New Rectangle(0, 0, bitmap__2.Width + 1, bitmap__2.Height + 1), 0, 0, bitmap__2.Width + 1, bitmap__2.Height + 1, GraphicsUnit.Pixel, imageAttributes)
+        Dim brightened As New System.Drawing.Bitmap(Img.Width, Img.Height)
+        Dim graphic As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(brightened)
+        graphic.DrawImage(Img, New Rectangle(0, 0, brightened.Width + 1, brightened.Height + 1), 0, 0, brightened.Width + 1, brightened.Height + 1, GraphicsUnit.Pixel, imageAttributes)
         If brightness < 0 Then
             matrixItems(4) = New Single() {1, 1, 1, 0, 1}
             imageAttributes.SetColorMatrix(New System.Drawing.Imaging.ColorMatrix(matrixItems), Drawing.Imaging.ColorMatrixFlag.[Default], Drawing.Imaging.ColorAdjustType.Bitmap)
-            graphics__3.CompositingMode = CompositingMode.SourceCopy
-            graphics__3.DrawImage(bitmap__2.Clone(), New Rectangle(0, 0, bitmap__2.Width + 1, bitmap__2.Height + 1), 0, 0, bitmap__2.Width + 1, bitmap__2.Height + 1, GraphicsUnit.Pixel, imageAttributes)
+            graphic.CompositingMode = CompositingMode.SourceCopy
+            graphic.DrawImage(brightened.Clone(), New Rectangle(0, 0, brightened.Width + 1, brightened.Height + 1), 0, 0, brightened.Width + 1, brightened.Height + 1, GraphicsUnit.Pixel, imageAttributes)
         End If
-        graphics__3.Dispose()
+        graphic.Dispose()
         imageAttributes.Dispose()
 
         ' The picture this step replaces is released, unless it is Img, which the next step uses.
         Dim replaced As Image = PictureBox1.Image
-        PictureBox1.Image = bitmap__2
+        PictureBox1.Image = brightened
         If replaced IsNot Img Then replaced.Dispose()
         ' The picture shown is Img's size again, so a percentage resize starts from it.
-        OriginalImageSize = bitmap__2.Size
+        OriginalImageSize = brightened.Size
         DomainUpDown1_SelectedItemChanged(Nothing, Nothing)
 
     End Sub
