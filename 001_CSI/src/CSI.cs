@@ -547,7 +547,7 @@ namespace CSI
 
 		public bool CheckTheAnswer()
 		{
-			if (Convert.ToDecimal(addend1 + addend2) == NumericUpDown1.Value)
+			if (addend1 + addend2 == NumericUpDown1.Value)
 			{
 				return true;
 			}
@@ -589,16 +589,16 @@ namespace CSI
 		#region "counting vowels"
 		public void VowelQuiz()
 		{
-			string Testing = "abcdefghijklmnopqrstuvwxyz";
+			string alphabet = "abcdefghijklmnopqrstuvwxyz";
 			System.Text.StringBuilder sb = new System.Text.StringBuilder();
-			System.Random x = new System.Random();
+			System.Random random = new System.Random();
 			if (Level == 1)
 			{
 				for (int i = 1, loopTo = 20; i <= loopTo; i++)
 				{
-					// Next(0, 25) never returns 25, so the last letter of Testing never appears.
-					int letter = x.Next(0, 25);
-					sb.Append(Testing.Substring(letter, 1));
+					// Next(0, 25) never returns 25, so the alphabet's last letter never appears.
+					int letter = random.Next(0, 25);
+					sb.Append(alphabet.Substring(letter, 1));
 				}
 				Label6.Text = sb.ToString();
 				// The answer is counted from the label text just set, so number always matches
@@ -609,8 +609,8 @@ namespace CSI
 			{
 				for (int i = 1, loopTo1 = 15; i <= loopTo1; i++)
 				{
-					int letter = x.Next(0, 25);
-					sb.Append(Testing.Substring(letter, 1));
+					int letter = random.Next(0, 25);
+					sb.Append(alphabet.Substring(letter, 1));
 				}
 				Label6.Text = sb.ToString();
 				number = this.CountVowels(Label6.Text);
@@ -910,10 +910,10 @@ namespace CSI
 					Label9.Text = Conversions.ToString(randomizer.Next(11, 400));
 					// On level 1 an even draw is halved before the prime test, so the shown value
 					// is what gets tested. For 398 the label shows 199, which counts as prime.
-					if (this.IsEven(Convert.ToInt32(Math.Round(Microsoft.VisualBasic.Conversion.Val(Label9.Text))))) Label9.Text = Conversions.ToString(Microsoft.VisualBasic.Conversion.Val(Label9.Text) / 2);
+					if (this.IsEven(Convert.ToInt32(Microsoft.VisualBasic.Conversion.Val(Label9.Text)))) Label9.Text = Conversions.ToString(Microsoft.VisualBasic.Conversion.Val(Label9.Text) / 2);
 					// primes is the hidden answer for round 3 and is compared with NumericUpDown3
 					// when OK is pressed.
-					if (this.IsPrime(Convert.ToInt64(Math.Round(Microsoft.VisualBasic.Conversion.Val(Label9.Text))))) primes += 1;
+					if (this.IsPrime(Convert.ToInt64(Microsoft.VisualBasic.Conversion.Val(Label9.Text)))) primes += 1;
 					count3 += 1;
 				}
 				else
@@ -926,7 +926,7 @@ namespace CSI
 			else if (count3 <= 15)
 			{
 				Label9.Text = Conversions.ToString(randomizer.Next(2, 200));
-                if (this.IsPrime(Convert.ToInt64(Math.Round(Microsoft.VisualBasic.Conversion.Val(Label9.Text))))) primes += 1;
+                if (this.IsPrime(Convert.ToInt64(Microsoft.VisualBasic.Conversion.Val(Label9.Text)))) primes += 1;
 				count3 += 1;
 			}
 			else
@@ -941,7 +941,7 @@ namespace CSI
 		#region "calculating the final CSI score and showing it, plus we also show screenshot and badge"
 		private void Button6_Click(object eventSender, EventArgs eventArgs)
 		{
-			int conc = default;
+			int tier = default;
 			ReadTypedText(NumericUpDown3);
 
 			// A zero-prime round would divide by zero below, so it instead subtracts the guess. An
@@ -956,11 +956,11 @@ namespace CSI
 				{
 					// An undercount earns a share of 20, so 3 of 4 primes gives 15. An overcount
 					// loses the same share, so answering 6 for 4 primes costs 10.
-					score += Convert.ToDouble(NumericUpDown3.Value) / Convert.ToDouble(primes) * 20;
+					score += Convert.ToDouble(NumericUpDown3.Value) / primes * 20;
 				}
 				else
 				{
-					score -= Convert.ToDouble(NumericUpDown3.Value - primes) / Convert.ToDouble(primes) * 20;
+					score -= Convert.ToDouble(NumericUpDown3.Value - primes) / primes * 20;
 				}
 			}
 			else
@@ -979,12 +979,12 @@ namespace CSI
 			// The badge tier is 0 below 100, 1 for 100 to 200, 2 above 200 up to 300, and 3 above
 			// 300, so 300.5 gives 3.
 			if (score >= 100 && score <= 200)
-				conc = 1;
+				tier = 1;
 			else if (score > 200 && score <= 300)
-				conc = 2;
+				tier = 2;
 			else if (score > 300)
-				conc = 3;
-			My.MyProject.Forms.Badge.Label4.Text = conc.ToString();
+				tier = 3;
+			My.MyProject.Forms.Badge.Label4.Text = tier.ToString();
 			My.MyProject.Forms.Badge.Show();
 
 			Label10.Text = sb.ToString();
@@ -1014,8 +1014,8 @@ namespace CSI
 			{
 				// Any exception from the capture form is caught and ignored, and the timer is
 				// stopped so it runs only once.
-				Capture.Form1 banana1 = new Capture.Form1();
-				banana1.Show();
+				Capture.Form1 capture = new Capture.Form1();
+				capture.Show();
 			}
 			catch (Exception)
 			{
