@@ -156,7 +156,9 @@ Public Class frmBasic
             matrixItems(4) = New Single() {1, 1, 1, 0, 1}
             imageAttributes.SetColorMatrix(New System.Drawing.Imaging.ColorMatrix(matrixItems), Drawing.Imaging.ColorMatrixFlag.[Default], Drawing.Imaging.ColorAdjustType.Bitmap)
             graphic.CompositingMode = CompositingMode.SourceCopy
-            graphic.DrawImage(brightened.Clone(), New Rectangle(0, 0, brightened.Width + 1, brightened.Height + 1), 0, 0, brightened.Width + 1, brightened.Height + 1, GraphicsUnit.Pixel, imageAttributes)
+            Using copy As Image = brightened.Clone()
+                graphic.DrawImage(copy, New Rectangle(0, 0, brightened.Width + 1, brightened.Height + 1), 0, 0, brightened.Width + 1, brightened.Height + 1, GraphicsUnit.Pixel, imageAttributes)
+            End Using
         End If
         graphic.Dispose()
         imageAttributes.Dispose()
